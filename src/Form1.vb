@@ -65,7 +65,7 @@ Public Class Form1
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' This keeps the URL box in step with the tab that has just been selected.
         Dim selectedBrowser As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
-        BunifuMaterialTextbox2.Text = selectedBrowser.Url.ToString()
+        BunifuMaterialTextbox2.Text = selectedBrowser.Url?.ToString()
 
     End Sub
 

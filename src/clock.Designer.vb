@@ -118,7 +118,6 @@ Partial Class clock
         Me.ClientSize = New System.Drawing.Size(498, 82)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Label1)
-        Me.Enabled = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "clock"
         Me.Text = "clock"

@@ -56,11 +56,11 @@ Public Class crntimer
 
     End Sub
 
-    Private Sub LightStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LightStripMenuItem_Click(sender As Object, e As EventArgs) Handles LightToolStripMenuItem.Click
         Panel1.BackColor = Color.LightGray
     End Sub
 
-    Private Sub DarkToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DarkToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DarkToolStripMenuItem.Click
         Panel1.BackColor = Color.DimGray
     End Sub
 
