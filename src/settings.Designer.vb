@@ -70,6 +70,7 @@ Partial Class settings
         '
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Location = New System.Drawing.Point(60, 90)
+        Me.RadioButton1.Size = New System.Drawing.Size(60, 17)
         Me.RadioButton1.TabIndex = 2
         Me.RadioButton1.TabStop = True
         Me.RadioButton1.Text = "Light"
@@ -80,6 +81,7 @@ Partial Class settings
         '
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.Location = New System.Drawing.Point(140, 90)
+        Me.RadioButton2.Size = New System.Drawing.Size(60, 17)
         Me.RadioButton2.TabIndex = 3
         Me.RadioButton2.TabStop = True
         Me.RadioButton2.Text = "Dark"
