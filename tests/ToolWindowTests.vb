@@ -88,6 +88,7 @@ Public Class ToolWindowTests
         Assert.EndsWith(" first message", written(0))
         Assert.EndsWith(" second message", written(1))
         Assert.True(IsDate(written(1).Substring(0, written(1).Length - " second message".Length)))
+        File.Delete(FeedbackFile)
     End Sub
 
     <Fact>
