@@ -25,10 +25,6 @@ Friend Module Ui
         GetType(Control).GetMethod("OnKeyPress", Flags).Invoke(control, {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
-    Function Field(target As Object, name As String) As Object
-        Return target.GetType().GetField(name, Flags).GetValue(target)
-    End Function
-
     Sub SetField(target As Object, name As String, value As Object)
         target.GetType().GetField(name, Flags).SetValue(target, value)
     End Sub

@@ -31,7 +31,6 @@ Namespace Bunifu.Framework.UI
                 MyBase.OnPaint(pe)
                 Return
             End If
-            pe.Graphics.Clear(BackColor)
             pe.Graphics.DrawImage(shown, -Zoom \ 2, -Zoom \ 2, Width + Zoom, Height + Zoom)
         End Sub
     End Class

@@ -138,11 +138,6 @@ Namespace Bunifu.Framework.UI
             MyBase.OnBackColorChanged(e)
         End Sub
 
-        Protected Overrides Sub OnParentBackColorChanged(e As EventArgs)
-            box.BackColor = BackColor
-            MyBase.OnParentBackColorChanged(e)
-        End Sub
-
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim lineColor As Color = LineIdleColor
