@@ -47,13 +47,13 @@ Public Class Form1
         ' The engine is chosen by an exact match on the saved Link value. Any other value shows
         ' the message and navigates nowhere.
         If My.Settings.Link = "google.com" Then
-            CurrentTab.Navigate("https://www.google.com/search?q=" & BunifuMaterialTextbox1.Text)
+            CurrentTab.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         ElseIf My.Settings.Link = "bing.com" Then
-            CurrentTab.Navigate("https://www.bing.com/search?q=" & BunifuMaterialTextbox1.Text)
+            CurrentTab.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         ElseIf My.Settings.Link = "duckduckgo.com" Then
-            CurrentTab.Navigate("https://duckduckgo.com/?q=" & BunifuMaterialTextbox1.Text)
+            CurrentTab.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         Else
             MsgBox("Use Link box!")
@@ -78,7 +78,10 @@ Public Class Form1
             Exit Sub
         Else
         End If
-        Me.TabControl1.TabPages.Remove(Me.TabControl1.SelectedTab)
+        Dim ClosedTab As TabPage = Me.TabControl1.SelectedTab
+        Me.TabControl1.TabPages.Remove(ClosedTab)
+        ' A removed page is not disposed by the TabControl; disposing it also disposes its browser.
+        ClosedTab.Dispose()
 
     End Sub
 
@@ -210,13 +213,13 @@ Public Class Form1
         If Asc(e.KeyChar) = 13 Then
             Dim CurrentTab As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
             If My.Settings.Link = "google.com" Then
-                CurrentTab.Navigate("https://www.google.com/search?q=" & BunifuMaterialTextbox1.Text)
+                CurrentTab.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             ElseIf My.Settings.Link = "bing.com" Then
-                CurrentTab.Navigate("https://www.bing.com/search?q=" & BunifuMaterialTextbox1.Text)
+                CurrentTab.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             ElseIf My.Settings.Link = "duckduckgo.com" Then
-                CurrentTab.Navigate("https://duckduckgo.com/?q=" & BunifuMaterialTextbox1.Text)
+                CurrentTab.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             Else
                 MsgBox("Use Link box!")
