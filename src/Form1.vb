@@ -4,7 +4,7 @@ Public Class Form1
  ''' <summary>
  ''' Builds a tab page that holds a docked CustomBrowser and navigates it to the given address.
  ''' </summary>
- Public Sub AddTab(ByRef URl As String, ByRef TabControl As TabControl)
+ Public Sub AddTab(ByRef Url As String, ByRef TabControl As TabControl)
         Dim MyBr As New CustomBrowser
         Dim MyTP As New TabPage
 
@@ -17,7 +17,7 @@ Public Class Form1
         MyTP.Controls.Add(MyBr)
         MyBr.Dock = DockStyle.Fill
         ' Navigation starts only after the browser is on the page and docked.
-        MyBr.Navigate(URl)
+        MyBr.Navigate(Url)
     End Sub
 
     Private Sub BunifuImageButton2_Click(sender As Object, e As EventArgs) Handles BunifuImageButton2.Click
@@ -43,17 +43,17 @@ Public Class Form1
     End Sub
 
     Private Sub BunifuImageButton9_Click(sender As Object, e As EventArgs) Handles BunifuImageButton9.Click
-        Dim CurrentTab As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
+        Dim selectedBrowser As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
         ' The engine is chosen by an exact match on the saved Link value. Any other value shows
         ' the message and navigates nowhere.
         If My.Settings.Link = "google.com" Then
-            CurrentTab.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+            selectedBrowser.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         ElseIf My.Settings.Link = "bing.com" Then
-            CurrentTab.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+            selectedBrowser.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         ElseIf My.Settings.Link = "duckduckgo.com" Then
-            CurrentTab.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+            selectedBrowser.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
         Else
             MsgBox("Use Link box!")
@@ -168,7 +168,7 @@ Public Class Form1
     Private Sub BunifuImageButton22_Click(sender As Object, e As EventArgs) Handles BunifuImageButton22.Click
         ' IsAvailable only reports whether a network connection is up. It does not contact any
         ' server.
-        If My.Computer.Network.IsAvailable = True Then
+        If My.Computer.Network.IsAvailable Then
             MsgBox("Internet Connection: True")
         Else
             MsgBox("Internet Connection: False")
@@ -209,17 +209,16 @@ Public Class Form1
     ''' button give the same result.
     ''' </summary>
     Private Sub BunifuMaterialTextbox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BunifuMaterialTextbox1.KeyPress
-        ' Character 13 is the carriage return sent by the Enter key.
-        If Asc(e.KeyChar) = 13 Then
-            Dim CurrentTab As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
+        If e.KeyChar = ControlChars.Cr Then
+            Dim selectedBrowser As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
             If My.Settings.Link = "google.com" Then
-                CurrentTab.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+                selectedBrowser.Navigate("https://www.google.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             ElseIf My.Settings.Link = "bing.com" Then
-                CurrentTab.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+                selectedBrowser.Navigate("https://www.bing.com/search?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             ElseIf My.Settings.Link = "duckduckgo.com" Then
-                CurrentTab.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
+                selectedBrowser.Navigate("https://duckduckgo.com/?q=" & Uri.EscapeDataString(BunifuMaterialTextbox1.Text))
 
             Else
                 MsgBox("Use Link box!")
@@ -229,7 +228,7 @@ Public Class Form1
     End Sub
 
     Private Sub BunifuMaterialTextbox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BunifuMaterialTextbox2.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             Dim selectedBrowser As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
             selectedBrowser.Navigate(BunifuMaterialTextbox2.Text)
         End If
@@ -240,9 +239,9 @@ Public Class Form1
     ''' the current tab.
     ''' </summary>
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
-            Dim CurrentTab As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
-            CurrentTab.Refresh()
+        If e.KeyChar = ControlChars.Cr Then
+            Dim selectedBrowser As CustomBrowser = CType(Me.TabControl1.SelectedTab.Tag, CustomBrowser)
+            selectedBrowser.Refresh()
         End If
     End Sub
 End Class

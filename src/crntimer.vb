@@ -27,7 +27,7 @@ Public Class crntimer
             Label1.Text = h & " : " & m & " : " & s & " : " & ms
         End If
         If s = 60 Then
-            s = 00
+            s = 0
             m += 1
             Label1.Text = h & " : " & m & " : " & s & " : " & ms
         End If
@@ -56,7 +56,7 @@ Public Class crntimer
 
     End Sub
 
-    Private Sub LightStripMenuItem_Click(sender As Object, e As EventArgs) Handles LightToolStripMenuItem.Click
+    Private Sub LightToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LightToolStripMenuItem.Click
         Panel1.BackColor = Color.LightGray
     End Sub
 

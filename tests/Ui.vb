@@ -22,7 +22,7 @@ Friend Module Ui
     End Sub
 
     Sub PressEnter(control As Control)
-        GetType(Control).GetMethod("OnKeyPress", Flags).Invoke(control, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyPress", Flags).Invoke(control, {New KeyPressEventArgs(ControlChars.Cr)})
     End Sub
 
     Sub SetField(target As Object, name As String, value As Object)
